@@ -90,12 +90,12 @@ Public Class frmMain
     End Sub
 
     Private Sub txtInput_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInput.MouseEnter
-        ' Clears the placeholder text, and also anything typed, on every hover.
-        txtInput.Text = ""
+        ' Clears the placeholder text on hover; anything typed stays.
+        If txtInput.Text = "Word to be added" Then txtInput.Text = ""
     End Sub
 
     Private Sub txtDescription_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescription.MouseEnter
-        txtDescription.Text = ""
+        If txtDescription.Text = "Description of word to be added" Then txtDescription.Text = ""
     End Sub
 
     Dim opacstatus As Integer

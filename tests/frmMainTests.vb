@@ -120,11 +120,17 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
-    Public Sub HoverClearsInputAndDescription()
+    Public Sub HoverClearsThePlaceholdersButKeepsWhatIsTyped()
         For Each box In {frm.txtInput, frm.txtDescription}
             Cursor.Position = box.PointToScreen(New Drawing.Point(4, 4))
             Settle()
             Assert.Equal("", box.Text)
+            box.Text = "typed"
+            Cursor.Position = Drawing.Point.Empty
+            Settle()
+            Cursor.Position = box.PointToScreen(New Drawing.Point(4, 4))
+            Settle()
+            Assert.Equal("typed", box.Text)
         Next
     End Sub
 End Class
